@@ -1,0 +1,7 @@
+Public Class Form1
+    Inherits Form
+
+    Public Sub New()
+        Me.BackgroundImage = My.Resources.bg1
+    End Sub
+End Class
