@@ -3,15 +3,13 @@ Public Class StartTest
     <Fact>
     Public Sub MainWindowShowsBg1AndClosingSavesSettings()
         Dim saved As Boolean
-        Dim background As Image = Nothing
+        Dim mainWindow As Form = Nothing
         Dim failure As Exception = Nothing
         Dim closeMainWindow As EventHandler =
             Sub()
                 RemoveHandler Application.Idle, closeMainWindow
                 AddHandler My.Settings.SettingsSaving, Sub() saved = True
-                Dim mainWindow = Application.OpenForms(0)
-                Assert.IsType(Of Form1)(mainWindow)
-                background = mainWindow.BackgroundImage
+                mainWindow = Application.OpenForms(0)
                 mainWindow.Close()
             End Sub
         Dim ui As New Thread(
@@ -27,7 +25,8 @@ Public Class StartTest
         ui.Start()
         Assert.True(ui.Join(60000), "Run did not end when the main window closed")
         Assert.Null(failure)
-        Assert.Equal(My.Resources.bg1.Size, background.Size)
+        Assert.IsType(Of Form1)(mainWindow)
+        Assert.Equal(My.Resources.bg1.Size, mainWindow.BackgroundImage.Size)
         Assert.True(saved, "My.Settings was not saved at shutdown")
     End Sub
 End Class
